@@ -201,7 +201,7 @@ Partial Class MainForm
 		'
 		Me.lblCurrentVersion.Location = New System.Drawing.Point(12, 487)
 		Me.lblCurrentVersion.Name = "lblCurrentVersion"
-		Me.lblCurrentVersion.Size = New System.Drawing.Size(256, 11)
+		Me.lblCurrentVersion.Size = New System.Drawing.Size(256, 13)
 		Me.lblCurrentVersion.TabIndex = 23
 		Me.lblCurrentVersion.Text = "Current Version: 1.0.0.0"
 		'
@@ -214,6 +214,7 @@ Partial Class MainForm
 		Me.lblLatestVersion.TabIndex = 25
 		Me.lblLatestVersion.TabStop = True
 		Me.lblLatestVersion.Text = "Latest Version: 1.0.0.0"
+		AddHandler Me.lblLatestVersion.LinkClicked, AddressOf Me.LblLatestVersionLinkClicked
 		'
 		'MainForm
 		'

@@ -417,6 +417,9 @@ Public Partial Class MainForm
 		If chassis = "G" Then
 			lstBody.Items.Clear()
 			lstWing.Items.Clear()
+			' The body and wing codes chosen for the previous rollcage go with the lists they came from.
+			body = "?"
+			wing = "??"
 			' "01 - None" is the first wing option for every Gordge rollcage. The options that
 			' follow use number ranges that depend on the rollcage.
 			lstWing.Items.Add("01 - None")
