@@ -1,3 +1,6 @@
+' Mono's Windows Forms crashes the test host when two threads build forms at once.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Drives MainForm as the program builds it: its own handlers run when a list's selection changes,
 ''' and Generate writes the joined codes into txtGenerate.
