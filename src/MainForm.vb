@@ -21,7 +21,7 @@ Public Partial Class MainForm
 	''' This is the rocker cover list for every chassis except Gordge. It only adds items, so the
 	''' caller must clear the list first or the entries will appear twice.
 	''' </summary>
-	Sub rockerCoversSub1()
+	Sub addRockerCovers()
 		lstRockerCovers.Items.Add("00 - None")
 		lstRockerCovers.Items.Add("01 - Standard")
 		lstRockerCovers.Items.Add("02 - Chevrolet")
@@ -54,7 +54,7 @@ Public Partial Class MainForm
 	''' higher than in the other list. The same name therefore gets a different code depending on
 	''' the chassis.
 	''' </summary>
-	Sub rockerCoversSub2()
+	Sub addGordgeRockerCovers()
 		lstRockerCovers.Items.Add("00 - None")
 		lstRockerCovers.Items.Add("01 - Standard")
 		lstRockerCovers.Items.Add("02 - Ace")
@@ -194,7 +194,7 @@ Public Partial Class MainForm
 			' Each branch re-enables the list because Tank disables it. A branch that left this
 			' out would keep the list disabled after Tank had been chosen.
 			lstRockerCovers.Enabled = True
-			rockerCoversSub1()
+			addRockerCovers()
 		ElseIf selectedItem = "C - Chucky" Then
 			'Chucky---------------------------------------------------
 			lstRollcage.Items.Add("H - Chucky")
@@ -214,7 +214,7 @@ Public Partial Class MainForm
 			lstWing.Items.Add("08 - Square Fin")
 			lstWing.Items.Add("09 - Shark Fin")
 			lstRockerCovers.Enabled = True
-			rockerCoversSub1()
+			addRockerCovers()
 		ElseIf selectedItem = "G - Gordge" Then
 			'Gordge----------------------------------------------------------'
 			lstRollcage.Items.Add("H - Hemi")
@@ -257,7 +257,7 @@ Public Partial Class MainForm
 			lstBonnet.Items.Add("99 - Gordge Pro Low Mesh")
 			lstRockerCovers.Enabled = True
 			' Only Gordge uses the second rocker cover numbering.
-			rockerCoversSub2()
+			addGordgeRockerCovers()
 		ElseIf selectedItem = "K - Kuriger" Then
 			'Kuriger--------------------------------------------------------------'
 			lstRollcage.Items.Add("P - Ford Y 1")
@@ -307,7 +307,7 @@ Public Partial Class MainForm
 			lstWing.Items.Add("98 - Smith L")
 			lstWing.Items.Add("99 - Single Busters Flag")
 			lstRockerCovers.Enabled = True
-			rockerCoversSub1()
+			addRockerCovers()
 		ElseIf selectedItem = "N - New Gordge" Then
 			'new Gordge---------------------------------------------------' 
 			lstRollcage.Items.Add("G - New Gordge")
@@ -324,7 +324,7 @@ Public Partial Class MainForm
 			lstWing.Items.Add("07 - Shark Fin")
 			lstWing.Items.Add("08 - Square Fin")
 			lstRockerCovers.Enabled = True
-			rockerCoversSub1()
+			addRockerCovers()
 		ElseIf selectedItem = "P - Proctor" Then
 			'Proctor----------------------------------------------------------'
 			lstRollcage.Items.Add("R - Proctor")
@@ -342,7 +342,7 @@ Public Partial Class MainForm
 			lstWing.Items.Add("04 - Double")
 			lstWing.Items.Add("05 - Single")
 			lstRockerCovers.Enabled = True
-			rockerCoversSub1()
+			addRockerCovers()
 		ElseIf selectedItem = "R - Rees" Then
 			'Rees----------------------------------------------------'
 			lstRollcage.Items.Add("N - Rees")
@@ -360,7 +360,7 @@ Public Partial Class MainForm
 			lstWing.Items.Add("04 - Double")
 			lstWing.Items.Add("05 - Double Low")
 			lstRockerCovers.Enabled = True
-			rockerCoversSub1()
+			addRockerCovers()
 		ElseIf selectedItem = "T - Tank" Then
 			'Tank------------------------------------------'
 			lstRollcage.Items.Add("N - Tank")
@@ -403,7 +403,7 @@ Public Partial Class MainForm
 			lstWing.Items.Add("05 - Single")
 			lstWing.Items.Add("99 - Double Forward")
 			lstRockerCovers.Enabled = True
-			rockerCoversSub1()
+			addRockerCovers()
 		End If
 	End Sub
 	
