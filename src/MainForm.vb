@@ -107,7 +107,6 @@ Public Partial Class MainForm
 			'laterst version
 			lblCurrentVersion.Text = "Current Version: " & Me.ProductVersion
 			Dim file As String = Application.StartupPath & "/GenStringVersion.txt"
-			Dim ver As String = My.Application.Info.Version.ToString()
 			' DownloadFile called without an overwrite argument throws if the target file already
 			' exists. A copy left over from an earlier run is therefore removed first.
 			If My.Computer.FileSystem.FileExists(file) Then My.Computer.FileSystem.DeleteFile(file)
